@@ -1,0 +1,75 @@
+Imports WindowsApplication1
+
+''' <summary>
+''' Drives Ch10CollectionPlay as a user would: picks a collection, types a name, clicks a button.
+''' </summary>
+Public Class CollectionPlayTests
+    Implements IDisposable
+
+    Private ReadOnly form As New Ch10CollectionPlay
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    Private Function Click(ByVal button As String, ByVal collection As String, ByVal name As String) As String()
+        CType(form.Controls("choiceListBox"), ListBox).SelectedItem = collection
+        form.Controls("nameTextBox").Text = name
+        Return ClickAndRead(CType(form.Controls(button), Button))
+    End Function
+
+    Private Function Held(ByVal field As String) As Object
+        Return GetType(Ch10CollectionPlay).GetField(field, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+    End Function
+
+    <Fact>
+    Public Sub AddPutsTheNameInTheChosenCollectionAndClearsTheChoice()
+        For Each collection As String In {"Queue", "Stack", "Hash Table", "Sorted List"}
+            Assert.Null(Click("allButton", collection, "Alice"))
+            Assert.Equal(-1, CType(form.Controls("choiceListBox"), ListBox).SelectedIndex)
+        Next
+        Assert.Equal("Alice", Held("myQueue").Peek())
+        Assert.Equal("Alice", Held("myStack").Peek())
+        Assert.Equal("Alice", Held("myHashTable")("Alice".GetHashCode.ToString()))
+        Assert.Equal("Alice", Held("mySortedList")("Ali"))
+    End Sub
+
+    <Fact>
+    Public Sub AddWarnsWithoutACollectionOrAName()
+        Assert.Equal("Missing Selection Type", Click("allButton", Nothing, "Alice")(0))
+        Assert.Equal("No Name", Click("allButton", "Queue", "")(0))
+        Assert.Equal(0, Held("myQueue").Count)
+    End Sub
+
+    <Fact>
+    Public Sub RemoveGivesBackTheNameEachCollectionHolds()
+        For Each collection As String In {"Queue", "Stack", "Hash Table"}
+            Click("allButton", collection, "Ann")
+            Click("allButton", collection, "Bob")
+        Next
+        Click("allButton", "Sorted List", "Robert")
+        Assert.Equal("The name is:  Ann", Click("removeButton", "Queue", "")(1))
+        Assert.Equal("The name is:  Bob", Click("removeButton", "Stack", "")(1))
+        Assert.Equal("The name is:  Bob", Click("removeButton", "Hash Table", "Bob")(1))
+        Assert.Equal("The name is:  Robert", Click("removeButton", "Sorted List", "Robin")(1))
+        Assert.Equal(1, Held("myHashTable").Count)
+        Assert.Equal(0, Held("mySortedList").Count)
+    End Sub
+
+    <Fact>
+    Public Sub RemoveWarnsWhenNothingIsChosenEmptyOrNotHeld()
+        Assert.Equal("Missing Selection Type", Click("removeButton", Nothing, "Ann")(0))
+        Assert.Equal("Empty Queue", Click("removeButton", "Queue", "")(0))
+        Assert.Equal("The Stack is empty--cannot remove from empty stack.", Click("removeButton", "Stack", "")(1))
+        Assert.Equal("The Hash Table is empty--cannot remove from empty stack.", Click("removeButton", "Hash Table", "Ann")(1))
+        Assert.Equal("The Sorted List is empty--cannot remove from empty stack.", Click("removeButton", "Sorted List", "Ann")(1))
+        Click("allButton", "Hash Table", "Ann")
+        Click("allButton", "Sorted List", "Ann")
+        Assert.Equal("The name is not in the list.", Click("removeButton", "Hash Table", "Zed")(1))
+        Assert.Equal("The name is not in the list.", Click("removeButton", "Sorted List", "Zed")(1))
+    End Sub
+End Class
