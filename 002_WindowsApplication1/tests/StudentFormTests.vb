@@ -1,0 +1,65 @@
+Imports WindowsApplication1
+
+''' <summary>
+''' Drives studentForm as a user would: types a student's ID and names, clicks Add or View.
+''' </summary>
+Public Class StudentFormTests
+    Implements IDisposable
+
+    Private ReadOnly form As New studentForm
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    Private ReadOnly Property IDs As ComboBox
+        Get
+            Return CType(form.Controls("IDComboBox"), ComboBox)
+        End Get
+    End Property
+
+    Private Sub Add(ByVal id As String, ByVal first As String, ByVal last As String)
+        IDs.Text = id
+        form.Controls("firstNameTextBox").Text = first
+        form.Controls("lastNameTextBox").Text = last
+        Assert.Null(ClickAndRead(CType(form.Controls("addButton"), Button)))
+    End Sub
+
+    Private Function View() As String()
+        Return ClickAndRead(CType(form.Controls("removeButton"), Button))
+    End Function
+
+    <Fact>
+    Public Sub AddStoresTheStudentUnderItsIDAndClearsTheFields()
+        Add("7", "Ann", "Lee")
+        Dim table As Hashtable = GetType(studentForm).GetField("studentStructure", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+        Dim stored As People = table("7".GetHashCode.ToString())
+        Assert.Equal({"Ann", "Lee", "7"}, {stored.FirstName, stored.LastName, stored.IDNumber.ToString()})
+        Assert.Equal({"7"}, IDs.Items.Cast(Of String)())
+        Assert.Equal({"", "", ""}, {IDs.Text, form.Controls("firstNameTextBox").Text, form.Controls("lastNameTextBox").Text})
+    End Sub
+
+    <Fact>
+    Public Sub ViewShowsTheStudentOfTheChosenID()
+        Assert.Equal("View", form.Controls("removeButton").Text)
+        Add("7", "Ann", "Lee")
+        Add("9", "Bob", "Kay")
+        IDs.SelectedItem = "7"
+        Assert.Equal("Ann Lee 7", View()(1))
+        IDs.SelectedItem = "9"
+        Assert.Equal("Bob Kay 9", View()(1))
+    End Sub
+
+    <Fact>
+    Public Sub ViewWarnsWhenTheTableIsEmptyOrTheIDNotAdded()
+        IDs.Text = "7"
+        Assert.Equal("Table is empty!", View()(1))
+        Add("7", "Ann", "Lee")
+        IDs.Text = "8"
+        Assert.Equal("Student not found!", View()(1))
+    End Sub
+End Class
