@@ -1,5 +1,3 @@
-Imports WindowsApplication1
-
 ''' <summary>
 ''' Drives Ch10CollectionPlay as a user would: picks a collection, types a name, clicks a button.
 ''' </summary>

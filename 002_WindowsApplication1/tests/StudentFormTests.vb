@@ -1,5 +1,3 @@
-Imports WindowsApplication1
-
 ''' <summary>
 ''' Drives studentForm as a user would: types a student's ID and names, clicks Add or View.
 ''' </summary>
