@@ -2,26 +2,12 @@
 ''' Drives Ch10CollectionPlay as a user would: picks a collection, types a name, clicks a button.
 ''' </summary>
 Public Class CollectionPlayTests
-    Implements IDisposable
-
-    Private ReadOnly form As New Ch10CollectionPlay
-
-    Public Sub New()
-        form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits FormTest(Of Ch10CollectionPlay)
 
     Private Function Click(ByVal button As String, ByVal collection As String, ByVal name As String) As String()
         CType(form.Controls("choiceListBox"), ListBox).SelectedItem = collection
         form.Controls("nameTextBox").Text = name
         Return ClickAndRead(CType(form.Controls(button), Button))
-    End Function
-
-    Private Function Held(ByVal field As String) As Object
-        Return GetType(Ch10CollectionPlay).GetField(field, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
     End Function
 
     <Fact>
@@ -30,17 +16,17 @@ Public Class CollectionPlayTests
             Assert.Null(Click("allButton", collection, "Alice"))
             Assert.Equal(-1, CType(form.Controls("choiceListBox"), ListBox).SelectedIndex)
         Next
-        Assert.Equal("Alice", Held("myQueue").Peek())
-        Assert.Equal("Alice", Held("myStack").Peek())
-        Assert.Equal("Alice", Held("myHashTable")("Alice".GetHashCode.ToString()))
-        Assert.Equal("Alice", Held("mySortedList")("Ali"))
+        Assert.Equal("Alice", PrivateField("myQueue").Peek())
+        Assert.Equal("Alice", PrivateField("myStack").Peek())
+        Assert.Equal("Alice", PrivateField("myHashTable")("Alice".GetHashCode.ToString()))
+        Assert.Equal("Alice", PrivateField("mySortedList")("Ali"))
     End Sub
 
     <Fact>
     Public Sub AddWarnsWithoutACollectionOrAName()
         Assert.Equal("Missing Selection Type", Click("allButton", Nothing, "Alice")(0))
         Assert.Equal("No Name", Click("allButton", "Queue", "")(0))
-        Assert.Equal(0, Held("myQueue").Count)
+        Assert.Equal(0, PrivateField("myQueue").Count)
     End Sub
 
     <Fact>
@@ -54,8 +40,8 @@ Public Class CollectionPlayTests
         Assert.Equal("The name is:  Bob", Click("removeButton", "Stack", "")(1))
         Assert.Equal("The name is:  Bob", Click("removeButton", "Hash Table", "Bob")(1))
         Assert.Equal("The name is:  Robert", Click("removeButton", "Sorted List", "Robin")(1))
-        Assert.Equal(1, Held("myHashTable").Count)
-        Assert.Equal(0, Held("mySortedList").Count)
+        Assert.Equal(1, PrivateField("myHashTable").Count)
+        Assert.Equal(0, PrivateField("mySortedList").Count)
     End Sub
 
     <Fact>

@@ -2,17 +2,7 @@
 ''' Drives studentForm as a user would: types a student's ID and names, clicks Add or View.
 ''' </summary>
 Public Class StudentFormTests
-    Implements IDisposable
-
-    Private ReadOnly form As New studentForm
-
-    Public Sub New()
-        form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits FormTest(Of studentForm)
 
     Private ReadOnly Property IDs As ComboBox
         Get
@@ -34,7 +24,7 @@ Public Class StudentFormTests
     <Fact>
     Public Sub AddStoresTheStudentUnderItsIDAndClearsTheFields()
         Add("7", "Ann", "Lee")
-        Dim table As Hashtable = GetType(studentForm).GetField("studentStructure", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+        Dim table As Hashtable = PrivateField("studentStructure")
         Dim stored As People = table("7".GetHashCode.ToString())
         Assert.Equal({"Ann", "Lee", "7"}, {stored.FirstName, stored.LastName, stored.IDNumber.ToString()})
         Assert.Equal({"7"}, IDs.Items.Cast(Of String)())
