@@ -22,8 +22,11 @@ Public Module MessageBoxes
                 Next
             End Sub
         closer.Start()
-        button.PerformClick()
-        closer.Dispose()
+        Try
+            button.PerformClick()
+        Finally
+            closer.Dispose()
+        End Try
         Return shown
     End Function
 End Module
