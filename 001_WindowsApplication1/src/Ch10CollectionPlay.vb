@@ -39,16 +39,23 @@ Public Class Ch10CollectionPlay
                 choiceListBox.SelectedIndex = -1
             Case "Hash Table"
                 ' The key is the name's hash code as text, so removal must rebuild it from exactly
-                ' the same typed name. Adding the same name twice throws ArgumentException,
-                ' because Add rejects a duplicate key.
+                ' the same typed name. A name already held is refused, as Add rejects a duplicate key.
                 key = name.GetHashCode.ToString()
+                If myHashTable.ContainsKey(key) Then
+                    MessageBox.Show("The name is already in the list.", "Duplicate Name", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Return
+                End If
                 myHashTable.Add(key, name)
                 choiceListBox.SelectedIndex = -1
             Case "Sorted List"
                 ' Only the first three characters form the key. "Robert" and "Roberta" both give
-                ' "Rob", so the second Add throws ArgumentException. A name shorter than three
+                ' "Rob", so the second is refused. A name shorter than three
                 ' characters is used whole.
                 key = Strings.Left(name, 3)
+                If mySortedList.ContainsKey(key) Then
+                    MessageBox.Show("A name beginning with " & key & " is already in the list.", "Duplicate Name", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Return
+                End If
                 mySortedList.Add(key, name)
                 choiceListBox.SelectedIndex = -1
         End Select

@@ -23,10 +23,15 @@ Public Class CollectionPlayTests
     End Sub
 
     <Fact>
-    Public Sub AddWarnsWithoutACollectionOrAName()
+    Public Sub AddWarnsWithoutACollectionOrANameOrWhenTheKeyIsHeld()
         Assert.Equal("Missing Selection Type", Click("allButton", Nothing, "Alice")(0))
         Assert.Equal("No Name", Click("allButton", "Queue", "")(0))
         Assert.Equal(0, PrivateField("myQueue").Count)
+        Click("allButton", "Hash Table", "Ann")
+        Assert.Equal("Duplicate Name", Click("allButton", "Hash Table", "Ann")(0))
+        Click("allButton", "Sorted List", "Robert")
+        Assert.Equal("A name beginning with Rob is already in the list.", Click("allButton", "Sorted List", "Roberta")(1))
+        Assert.Equal("Robert", PrivateField("mySortedList")("Rob"))
     End Sub
 
     <Fact>

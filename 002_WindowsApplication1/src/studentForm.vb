@@ -11,8 +11,8 @@ Public Class studentForm
     Private studentStructure As Hashtable
 
     ''' <summary>
-    ''' CInt throws when the ID text is empty or not numeric. Hashtable.Add throws when the same ID
-    ''' text is added twice, because both produce the same key.
+    ''' An ID text that is empty or not a whole number is refused, and so is one already added,
+    ''' because Hashtable.Add rejects the same key twice.
     ''' </summary>
     Private Sub addButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addButton.Click
 
@@ -24,7 +24,13 @@ Public Class studentForm
         '    the key to Add the People object
         '    to the Hashtable.
         '
-        Dim newStudent As New People(firstNameTextBox.Text, lastNameTextBox.Text, CInt(IDComboBox.Text))
+        Dim idNumber As Integer
+        If Not Integer.TryParse(IDComboBox.Text, idNumber) Then
+            MessageBox.Show("The student ID must be a whole number.", "Invalid ID")
+            IDComboBox.Focus()
+            Return
+        End If
+        Dim newStudent As New People(firstNameTextBox.Text, lastNameTextBox.Text, idNumber)
         ' The key is the hash code of the ID text as a string, not the ID number itself.
         Dim keyItem As String
 
@@ -69,6 +75,11 @@ Public Class studentForm
         ' pair of elements into the Hashtable named
         ' studentStructure.
         '
+        If studentStructure.ContainsKey(keyItem) Then
+            MessageBox.Show("A student with this ID was already added.", "Duplicate ID")
+            IDComboBox.Focus()
+            Return
+        End If
         studentStructure.Add(keyItem, newStudent)
 
         '

@@ -10,12 +10,12 @@ Public Class StudentFormTests
         End Get
     End Property
 
-    Private Sub Add(ByVal id As String, ByVal first As String, ByVal last As String)
+    Private Function Add(ByVal id As String, ByVal first As String, ByVal last As String) As String()
         IDs.Text = id
         form.Controls("firstNameTextBox").Text = first
         form.Controls("lastNameTextBox").Text = last
-        Assert.Null(ClickAndRead(CType(form.Controls("addButton"), Button)))
-    End Sub
+        Return ClickAndRead(CType(form.Controls("addButton"), Button))
+    End Function
 
     Private Function View() As String()
         Return ClickAndRead(CType(form.Controls("removeButton"), Button))
@@ -23,12 +23,21 @@ Public Class StudentFormTests
 
     <Fact>
     Public Sub AddStoresTheStudentUnderItsIDAndClearsTheFields()
-        Add("7", "Ann", "Lee")
+        Assert.Null(Add("7", "Ann", "Lee"))
         Dim table As Hashtable = PrivateField("studentStructure")
         Dim stored As People = table("7".GetHashCode.ToString())
         Assert.Equal({"Ann", "Lee", "7"}, {stored.FirstName, stored.LastName, stored.IDNumber.ToString()})
         Assert.Equal({"7"}, IDs.Items.Cast(Of String)())
         Assert.Equal({"", "", ""}, {IDs.Text, form.Controls("firstNameTextBox").Text, form.Controls("lastNameTextBox").Text})
+    End Sub
+
+    <Fact>
+    Public Sub AddWarnsWhenTheIDIsNotANumberOrWasAlreadyAdded()
+        Assert.Equal("Invalid ID", Add("seven", "Ann", "Lee")(0))
+        Add("7", "Ann", "Lee")
+        Assert.Equal("Duplicate ID", Add("7", "Bob", "Kay")(0))
+        Assert.Equal("Ann", CType(PrivateField("studentStructure")("7".GetHashCode.ToString()), People).FirstName)
+        Assert.Equal({"7"}, IDs.Items.Cast(Of String)())
     End Sub
 
     <Fact>
