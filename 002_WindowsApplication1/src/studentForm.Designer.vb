@@ -26,7 +26,7 @@ Partial Class studentForm
         Me.firstNameTextBox = New System.Windows.Forms.TextBox
         Me.lastNameTextBox = New System.Windows.Forms.TextBox
         Me.addButton = New System.Windows.Forms.Button
-        Me.removeButton = New System.Windows.Forms.Button
+        Me.viewButton = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'IDComboBox
@@ -87,21 +87,21 @@ Partial Class studentForm
         Me.addButton.Text = "&Add"
         Me.addButton.UseVisualStyleBackColor = True
         '
-        'removeButton
+        'viewButton
         '
-        Me.removeButton.Location = New System.Drawing.Point(96, 115)
-        Me.removeButton.Name = "removeButton"
-        Me.removeButton.Size = New System.Drawing.Size(75, 23)
-        Me.removeButton.TabIndex = 7
-        Me.removeButton.Text = "&Remove"
-        Me.removeButton.UseVisualStyleBackColor = True
+        Me.viewButton.Location = New System.Drawing.Point(96, 115)
+        Me.viewButton.Name = "viewButton"
+        Me.viewButton.Size = New System.Drawing.Size(75, 23)
+        Me.viewButton.TabIndex = 7
+        Me.viewButton.Text = "&Remove"
+        Me.viewButton.UseVisualStyleBackColor = True
         '
         'studentForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(292, 266)
-        Me.Controls.Add(Me.removeButton)
+        Me.Controls.Add(Me.viewButton)
         Me.Controls.Add(Me.addButton)
         Me.Controls.Add(Me.lastNameTextBox)
         Me.Controls.Add(Me.firstNameTextBox)
@@ -122,5 +122,5 @@ Partial Class studentForm
     Friend WithEvents firstNameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents lastNameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents addButton As System.Windows.Forms.Button
-    Friend WithEvents removeButton As System.Windows.Forms.Button
+    Friend WithEvents viewButton As System.Windows.Forms.Button
 End Class

@@ -117,10 +117,10 @@ Public Class studentForm
         studentStructure = New Hashtable
         ' The designer labels this button Remove; it is relabeled here because its handler only
         ' displays a record.
-        removeButton.Text = "View"
+        viewButton.Text = "View"
     End Sub
 
-    Private Sub removeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeButton.Click
+    Private Sub viewButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles viewButton.Click
 
         '
         ' First, test if the Hashtable

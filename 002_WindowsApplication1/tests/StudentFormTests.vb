@@ -18,7 +18,7 @@ Public Class StudentFormTests
     End Function
 
     Private Function View() As String()
-        Return ClickAndRead(CType(form.Controls("removeButton"), Button))
+        Return ClickAndRead(CType(form.Controls("viewButton"), Button))
     End Function
 
     <Fact>
@@ -42,7 +42,7 @@ Public Class StudentFormTests
 
     <Fact>
     Public Sub ViewShowsTheStudentOfTheChosenID()
-        Assert.Equal("View", form.Controls("removeButton").Text)
+        Assert.Equal("View", form.Controls("viewButton").Text)
         Add("7", "Ann", "Lee")
         Add("9", "Bob", "Kay")
         IDs.SelectedItem = "7"
