@@ -20,7 +20,7 @@ Partial Class Ch10CollectionPlay
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.choiceListBox = New System.Windows.Forms.ListBox
-        Me.allButton = New System.Windows.Forms.Button
+        Me.addButton = New System.Windows.Forms.Button
         Me.nameTextBox = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.removeButton = New System.Windows.Forms.Button
@@ -35,14 +35,14 @@ Partial Class Ch10CollectionPlay
         Me.choiceListBox.Size = New System.Drawing.Size(120, 17)
         Me.choiceListBox.TabIndex = 0
         '
-        'allButton
+        'addButton
         '
-        Me.allButton.Location = New System.Drawing.Point(12, 37)
-        Me.allButton.Name = "allButton"
-        Me.allButton.Size = New System.Drawing.Size(75, 23)
-        Me.allButton.TabIndex = 1
-        Me.allButton.Text = "&Add"
-        Me.allButton.UseVisualStyleBackColor = True
+        Me.addButton.Location = New System.Drawing.Point(12, 37)
+        Me.addButton.Name = "addButton"
+        Me.addButton.Size = New System.Drawing.Size(75, 23)
+        Me.addButton.TabIndex = 1
+        Me.addButton.Text = "&Add"
+        Me.addButton.UseVisualStyleBackColor = True
         '
         'nameTextBox
         '
@@ -77,7 +77,7 @@ Partial Class Ch10CollectionPlay
         Me.Controls.Add(Me.removeButton)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.nameTextBox)
-        Me.Controls.Add(Me.allButton)
+        Me.Controls.Add(Me.addButton)
         Me.Controls.Add(Me.choiceListBox)
         Me.Name = "Ch10CollectionPlay"
         Me.Text = "Collection Play"
@@ -86,7 +86,7 @@ Partial Class Ch10CollectionPlay
 
     End Sub
     Friend WithEvents choiceListBox As System.Windows.Forms.ListBox
-    Friend WithEvents allButton As System.Windows.Forms.Button
+    Friend WithEvents addButton As System.Windows.Forms.Button
     Friend WithEvents nameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents removeButton As System.Windows.Forms.Button

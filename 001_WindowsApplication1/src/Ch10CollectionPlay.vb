@@ -8,7 +8,7 @@ Public Class Ch10CollectionPlay
     Dim mySortedList As New SortedList
 
     'Adding a name to the appropriate collection
-    Private Sub allButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles allButton.Click
+    Private Sub addButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addButton.Click
         'Display message if collection type is not selected
         If choiceListBox.SelectedIndex = -1 Then
             MessageBox.Show("You must select a collection type.", "Missing Selection Type", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -13,7 +13,7 @@ Public Class CollectionPlayTests
     <Fact>
     Public Sub AddPutsTheNameInTheChosenCollectionAndClearsTheChoice()
         For Each collection As String In {"Queue", "Stack", "Hash Table", "Sorted List"}
-            Assert.Null(Click("allButton", collection, "Alice"))
+            Assert.Null(Click("addButton", collection, "Alice"))
             Assert.Equal(-1, CType(form.Controls("choiceListBox"), ListBox).SelectedIndex)
         Next
         Assert.Equal("Alice", PrivateField("myQueue").Peek())
@@ -24,23 +24,23 @@ Public Class CollectionPlayTests
 
     <Fact>
     Public Sub AddWarnsWithoutACollectionOrANameOrWhenTheKeyIsHeld()
-        Assert.Equal("Missing Selection Type", Click("allButton", Nothing, "Alice")(0))
-        Assert.Equal("No Name", Click("allButton", "Queue", "")(0))
+        Assert.Equal("Missing Selection Type", Click("addButton", Nothing, "Alice")(0))
+        Assert.Equal("No Name", Click("addButton", "Queue", "")(0))
         Assert.Equal(0, PrivateField("myQueue").Count)
-        Click("allButton", "Hash Table", "Ann")
-        Assert.Equal("Duplicate Name", Click("allButton", "Hash Table", "Ann")(0))
-        Click("allButton", "Sorted List", "Robert")
-        Assert.Equal("A name beginning with Rob is already in the list.", Click("allButton", "Sorted List", "Roberta")(1))
+        Click("addButton", "Hash Table", "Ann")
+        Assert.Equal("Duplicate Name", Click("addButton", "Hash Table", "Ann")(0))
+        Click("addButton", "Sorted List", "Robert")
+        Assert.Equal("A name beginning with Rob is already in the list.", Click("addButton", "Sorted List", "Roberta")(1))
         Assert.Equal("Robert", PrivateField("mySortedList")("Rob"))
     End Sub
 
     <Fact>
     Public Sub RemoveGivesBackTheNameEachCollectionHolds()
         For Each collection As String In {"Queue", "Stack", "Hash Table"}
-            Click("allButton", collection, "Ann")
-            Click("allButton", collection, "Bob")
+            Click("addButton", collection, "Ann")
+            Click("addButton", collection, "Bob")
         Next
-        Click("allButton", "Sorted List", "Robert")
+        Click("addButton", "Sorted List", "Robert")
         Assert.Equal("The name is:  Ann", Click("removeButton", "Queue", "")(1))
         Assert.Equal("The name is:  Bob", Click("removeButton", "Stack", "")(1))
         Assert.Equal("The name is:  Bob", Click("removeButton", "Hash Table", "Bob")(1))
@@ -56,8 +56,8 @@ Public Class CollectionPlayTests
         Assert.Equal("The Stack is empty--cannot remove from empty stack.", Click("removeButton", "Stack", "")(1))
         Assert.Equal("The Hash Table is empty--cannot remove from empty stack.", Click("removeButton", "Hash Table", "Ann")(1))
         Assert.Equal("The Sorted List is empty--cannot remove from empty stack.", Click("removeButton", "Sorted List", "Ann")(1))
-        Click("allButton", "Hash Table", "Ann")
-        Click("allButton", "Sorted List", "Ann")
+        Click("addButton", "Hash Table", "Ann")
+        Click("addButton", "Sorted List", "Ann")
         Assert.Equal("The name is not in the list.", Click("removeButton", "Hash Table", "Zed")(1))
         Assert.Equal("The name is not in the list.", Click("removeButton", "Sorted List", "Zed")(1))
     End Sub
