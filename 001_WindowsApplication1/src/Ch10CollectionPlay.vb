@@ -70,7 +70,7 @@ Public Class Ch10CollectionPlay
         End If
 
         'Declare and assign values to variables
-        Dim key, name, selection, name2 As String
+        Dim key, name, selection As String
 
         name = nameTextBox.Text
         selection = choiceListBox.SelectedItem.ToString()
@@ -119,9 +119,9 @@ Public Class Ch10CollectionPlay
                     key = Strings.Left(name, 3)
                     ' This uses the same three-character key as Add, so typing "Robin" finds and
                     ' removes a stored "Robert".
-                    name2 = CStr(mySortedList.Item(key))
-                    If name2 <> "" Then
-                        MessageBox.Show("The name is:  " & name2)
+                    name = CStr(mySortedList.Item(key))
+                    If name <> "" Then
+                        MessageBox.Show("The name is:  " & name)
                         mySortedList.Remove(key)
                         choiceListBox.SelectedIndex = -1
                     Else
